@@ -30,7 +30,10 @@ Partial Class frmpasssave
         Dim IdentifyLabel As System.Windows.Forms.Label
         Dim LoginNameLabel As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmpasssave))
+        Me.ScreenLockDataSet = New ScreenLock.ScreenLockDataSet()
         Me.TbpasswordsaveBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TbpasswordsaveTableAdapter = New ScreenLock.ScreenLockDataSetTableAdapters.tbpasswordsaveTableAdapter()
+        Me.TableAdapterManager = New ScreenLock.ScreenLockDataSetTableAdapters.TableAdapterManager()
         Me.txtDescription = New System.Windows.Forms.TextBox()
         Me.txtusername = New System.Windows.Forms.TextBox()
         Me.txtPassword = New System.Windows.Forms.TextBox()
@@ -55,6 +58,7 @@ Partial Class frmpasssave
         MoreDetailsLabel = New System.Windows.Forms.Label()
         IdentifyLabel = New System.Windows.Forms.Label()
         LoginNameLabel = New System.Windows.Forms.Label()
+        CType(Me.ScreenLockDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TbpasswordsaveBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TbpasswordsaveBindingSource2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TbpasswordsaveBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -138,6 +142,28 @@ Partial Class frmpasssave
         LoginNameLabel.Size = New System.Drawing.Size(74, 16)
         LoginNameLabel.TabIndex = 17
         LoginNameLabel.Text = "שם משתמש:"
+        '
+        'ScreenLockDataSet
+        '
+        Me.ScreenLockDataSet.DataSetName = "ScreenLockDataSet"
+        Me.ScreenLockDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'TbpasswordsaveBindingSource
+        '
+        Me.TbpasswordsaveBindingSource.DataMember = "tbpasswordsave"
+        Me.TbpasswordsaveBindingSource.DataSource = Me.ScreenLockDataSet
+        '
+        'TbpasswordsaveTableAdapter
+        '
+        Me.TbpasswordsaveTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.tbltimeTableAdapter = Nothing
+        Me.TableAdapterManager.tblusersaccoutsTableAdapter = Nothing
+        Me.TableAdapterManager.tbpasswordsaveTableAdapter = Me.TbpasswordsaveTableAdapter
+        Me.TableAdapterManager.UpdateOrder = ScreenLock.ScreenLockDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'txtDescription
         '
@@ -231,6 +257,10 @@ Partial Class frmpasssave
         Me.ListBox1.Size = New System.Drawing.Size(430, 604)
         Me.ListBox1.TabIndex = 51
         Me.ListBox1.ValueMember = "ID"
+        '
+        'TbpasswordsaveBindingSource2
+        '
+        Me.TbpasswordsaveBindingSource2.DataSource = Me.TbpasswordsaveBindingSource
         '
         'btnopenurl
         '
@@ -364,6 +394,7 @@ Partial Class frmpasssave
         Me.Name = "frmpasssave"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "הוספה \עריכה \ של הסיסמאות שלי"
+        CType(Me.ScreenLockDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TbpasswordsaveBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TbpasswordsaveBindingSource2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TbpasswordsaveBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -374,7 +405,10 @@ Partial Class frmpasssave
 
     End Sub
 
+    Friend WithEvents ScreenLockDataSet As ScreenLockDataSet
     Friend WithEvents TbpasswordsaveBindingSource As BindingSource
+    Friend WithEvents TbpasswordsaveTableAdapter As ScreenLockDataSetTableAdapters.tbpasswordsaveTableAdapter
+    Friend WithEvents TableAdapterManager As ScreenLockDataSetTableAdapters.TableAdapterManager
     Friend WithEvents txtDescription As TextBox
     Friend WithEvents txtusername As TextBox
     Friend WithEvents txtPassword As TextBox

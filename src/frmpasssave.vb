@@ -1,5 +1,29 @@
 Public Class frmpasssave
 
+    Private Sub frmpasssave_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.TbpasswordsaveTableAdapter.Fill(Me.ScreenLockDataSet.tbpasswordsave)
+    End Sub
+
+    Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
+        Try
+            Me.Validate()
+            Me.TbpasswordsaveBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.ScreenLockDataSet)
+            MessageBox.Show("הנתונים נשמרו בהצלחה", "Information", MessageBoxButtons.OK)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
+        If MsgBox("אתה בטוח שאתה רוצה למחוק את הרשומה?", MsgBoxStyle.YesNo, "אתה בטוח") = MsgBoxResult.Yes Then
+            Try
+                Me.TbpasswordsaveBindingSource.RemoveCurrent()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+        End If
+    End Sub
 
     Private Sub btnNew_Click_1(sender As Object, e As EventArgs) Handles btnNew.Click
         Try
@@ -45,6 +69,7 @@ Public Class frmpasssave
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        TbpasswordsaveBindingSource.Position = ListBox1.SelectedIndex
         txtdim.Text = txtDescription.Text
     End Sub
 
