@@ -82,6 +82,8 @@ Public Class accountsedit
     Private Sub btnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
         Try
             Me.TblusersaccoutsBindingSource.AddNew()
+            ' Under Mono AddNew leaves the position where it was: move to the new row, the last.
+            Me.TblusersaccoutsBindingSource.MoveLast()
             txtUserName.Select()
         Catch ex As Exception
             MessageBox.Show(ex.Message)

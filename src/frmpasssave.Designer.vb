@@ -244,7 +244,7 @@ Partial Class frmpasssave
         '
         Me.ListBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ListBox1.DataSource = Me.TbpasswordsaveBindingSource2
+        Me.ListBox1.DataSource = Me.TbpasswordsaveBindingSource
         Me.ListBox1.DisplayMember = "Description"
         Me.ListBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
         Me.ListBox1.FormattingEnabled = True
@@ -257,10 +257,6 @@ Partial Class frmpasssave
         Me.ListBox1.Size = New System.Drawing.Size(430, 604)
         Me.ListBox1.TabIndex = 51
         Me.ListBox1.ValueMember = "ID"
-        '
-        'TbpasswordsaveBindingSource2
-        '
-        Me.TbpasswordsaveBindingSource2.DataSource = Me.TbpasswordsaveBindingSource
         '
         'btnopenurl
         '

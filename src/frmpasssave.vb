@@ -31,6 +31,8 @@ Public Class frmpasssave
 
             ' The new blank row becomes current, so the bound boxes show it.
             TbpasswordsaveBindingSource.AddNew()
+            ' Under Mono AddNew leaves the position where it was: move to the new row, the last.
+            TbpasswordsaveBindingSource.MoveLast()
             txtDescription.Select()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -69,7 +71,6 @@ Public Class frmpasssave
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
-        TbpasswordsaveBindingSource.Position = ListBox1.SelectedIndex
         txtdim.Text = txtDescription.Text
     End Sub
 

@@ -22,11 +22,11 @@ Public Class Form1Tests
         UI.Run(Sub()
                    Dim main = Forms.Form1
                    main.Show()
-                   main.btndelay.PerformClick()
+                   UI.Click(main.btndelay)
                    Dim dialog = Forms.stopservice
                    Assert.True(dialog.Visible)
                    dialog.ComboBox1.SelectedIndex = 2
-                   dialog.Button1.PerformClick()
+                   UI.Click(dialog.Button1)
                    Assert.Equal("3600", main.txttimer.Text)
                    Assert.False(dialog.Visible)
                    Assert.False(main.btndelay.Visible)
@@ -44,12 +44,12 @@ Public Class Form1Tests
         UI.Run(Sub()
                    Dim main = Forms.Form1
                    main.Show()
-                   main.btndelay.PerformClick()
-                   Forms.stopservice.Button2.PerformClick()
+                   UI.Click(main.btndelay)
+                   UI.Click(Forms.stopservice.Button2)
                    Assert.False(Forms.stopservice.Visible)
                    Assert.True(main.Visible)
-                   main.btndelay.PerformClick()
-                   Forms.stopservice.Button1.PerformClick()
+                   UI.Click(main.btndelay)
+                   UI.Click(Forms.stopservice.Button1)
                    Assert.False(main.timtimer.Enabled)
                    Assert.Equal("", main.txttimer.Text)
                End Sub)
@@ -60,10 +60,10 @@ Public Class Form1Tests
         UI.Run(Sub()
                    Dim main = Forms.Form1
                    main.Show()
-                   main.btndelay.PerformClick()
+                   UI.Click(main.btndelay)
                    Forms.stopservice.ComboBox1.SelectedIndex = 0
-                   Forms.stopservice.Button1.PerformClick()
-                   main.btnstopdelay.PerformClick()
+                   UI.Click(Forms.stopservice.Button1)
+                   UI.Click(main.btnstopdelay)
                    AssertNotSuspended(main)
                End Sub)
     End Sub
@@ -73,9 +73,9 @@ Public Class Form1Tests
         UI.Run(Sub()
                    Dim main = Forms.Form1
                    main.Show()
-                   main.btndelay.PerformClick()
+                   UI.Click(main.btndelay)
                    Forms.stopservice.ComboBox1.SelectedIndex = 0
-                   Forms.stopservice.Button1.PerformClick()
+                   UI.Click(Forms.stopservice.Button1)
                    main.txttimer.Text = "2"
                    UI.Pump(2600)
                    Assert.Equal("0", main.txttimer.Text)

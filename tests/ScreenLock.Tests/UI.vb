@@ -14,9 +14,12 @@ Friend Module UI
         End Get
     End Property
 
-    Public Sub Run(body As Action)
-        IO.File.Delete(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ScreenLock.db"))
+    ' keepDatabase runs the program again on the database that the last run left, as a restart does.
+    Public Sub Run(body As Action, Optional keepDatabase As Boolean = False)
+        If Not keepDatabase Then IO.File.Delete(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ScreenLock.db"))
         Messages.Clear()
+        ' The start command makes the Run key, which Mono's registry lacks at first.
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").Close()
         Answer = DialogResult.Yes
         Dim failure As Exception = Nothing
         Dim thread As New Thread(
@@ -53,6 +56,12 @@ Friend Module UI
     Public Sub Type(box As Control, text As String)
         box.Select()
         box.Text = text
+    End Sub
+
+    ' Clicks a button as a user does: the button takes the focus, which validates the box that had it.
+    Public Sub Click(button As Button)
+        button.Select()
+        button.PerformClick()
     End Sub
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
