@@ -39,6 +39,7 @@ Public Class VaultTests
                End Sub)
     End Sub
 
+    ' The deleted entry was saved in the same run: its delete needs the id that the database gave it.
     <Fact>
     Public Sub AddedEntriesStayAndDeletedOnesStayGone()
         UI.Run(Sub()
@@ -49,15 +50,11 @@ Public Class VaultTests
                        UI.Type(form.txtPassword, "pw " & description)
                        UI.Click(form.BtnSave)
                    Next
-               End Sub)
-        UI.Run(Sub()
-                   Dim form = OpenVault()
-                   Assert.Equal("bank,mail", Listed(form))
                    Pick(form, 0)
                    UI.Click(form.btnDelete)
                    UI.Click(form.BtnSave)
-                   Assert.Equal({"אתה בטוח שאתה רוצה למחוק את הרשומה?", "הנתונים נשמרו בהצלחה"}, Messages)
-               End Sub, keepDatabase:=True)
+                   Assert.Equal({"הנתונים נשמרו בהצלחה", "הנתונים נשמרו בהצלחה", "אתה בטוח שאתה רוצה למחוק את הרשומה?", "הנתונים נשמרו בהצלחה"}, Messages)
+               End Sub)
         UI.Run(Sub()
                    Dim form = OpenVault()
                    Assert.Equal("mail", Listed(form))
