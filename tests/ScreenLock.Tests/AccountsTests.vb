@@ -22,6 +22,13 @@ Public Class AccountsTests
         UI.Type(form.txtferify, verify)
     End Sub
 
+    Private Shared Sub AddAccount(form As Global.ScreenLock.accountsedit, userName As String)
+        UI.Click(form.btnNew)
+        UI.Type(form.txtUserName, userName)
+        EnterPassword(form, "pw", "pw")
+        UI.Click(form.BtnSave)
+    End Sub
+
     <Fact>
     Public Sub NewAdminPasswordIsSaved()
         UI.Run(Sub()
@@ -68,10 +75,7 @@ Public Class AccountsTests
     Public Sub NewAccountIsKept()
         UI.Run(Sub()
                    Dim form = OpenAccounts()
-                   UI.Click(form.btnNew)
-                   UI.Type(form.txtUserName, "dana")
-                   EnterPassword(form, "pw", "pw")
-                   UI.Click(form.BtnSave)
+                   AddAccount(form, "dana")
                    Assert.Equal({Saved}, Messages)
                End Sub)
         Assert.Matches("^admin:[^,]*,dana:pw$", SavedAccounts())
@@ -81,10 +85,7 @@ Public Class AccountsTests
     Public Sub PickedAccountIsDeletedAndStaysDeleted()
         UI.Run(Sub()
                    Dim form = OpenAccounts()
-                   UI.Click(form.btnNew)
-                   UI.Type(form.txtUserName, "dana")
-                   EnterPassword(form, "pw", "pw")
-                   UI.Click(form.BtnSave)
+                   AddAccount(form, "dana")
                    form = OpenAccounts()
                    form.ComboBox1.SelectedIndex = 1
                    UI.Click(form.btnDelete)

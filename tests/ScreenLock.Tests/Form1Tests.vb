@@ -58,11 +58,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub StopDelayEndsTheSuspension()
         UI.Run(Sub()
-                   Dim main = Forms.Form1
-                   main.Show()
-                   UI.Click(main.btndelay)
-                   Forms.stopservice.ComboBox1.SelectedIndex = 0
-                   UI.Click(Forms.stopservice.Button1)
+                   Dim main = Suspend()
                    UI.Click(main.btnstopdelay)
                    AssertNotSuspended(main)
                End Sub)
@@ -71,17 +67,23 @@ Public Class Form1Tests
     <Fact>
     Public Sub CountdownEndsTheSuspensionAtZero()
         UI.Run(Sub()
-                   Dim main = Forms.Form1
-                   main.Show()
-                   UI.Click(main.btndelay)
-                   Forms.stopservice.ComboBox1.SelectedIndex = 0
-                   UI.Click(Forms.stopservice.Button1)
+                   Dim main = Suspend()
                    main.txttimer.Text = "2"
                    UI.Pump(2600)
                    Assert.Equal("0", main.txttimer.Text)
                    AssertNotSuspended(main)
                End Sub)
     End Sub
+
+    ' Suspends the protection for the first period, from Form1.
+    Private Function Suspend() As Global.ScreenLock.Form1
+        Dim main = Forms.Form1
+        main.Show()
+        UI.Click(main.btndelay)
+        Forms.stopservice.ComboBox1.SelectedIndex = 0
+        UI.Click(Forms.stopservice.Button1)
+        Return main
+    End Function
 
     Private Sub AssertNotSuspended(main As Global.ScreenLock.Form1)
         Assert.False(main.timtimer.Enabled)
