@@ -211,7 +211,6 @@ Partial Class accountsedit
         '
         'txtferify
         '
-        Me.txtferify.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblusersaccoutsBindingSource, "password", True))
         Me.txtferify.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
         Me.txtferify.Location = New System.Drawing.Point(9, 122)
         Me.txtferify.Name = "txtferify"

@@ -199,8 +199,9 @@ Public Class accountsedit
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run",
-True).SetValue(Application.ProductName, Application.ExecutablePath)
+        Using key = My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+            key.SetValue(Application.ProductName, Application.ExecutablePath)
+        End Using
         Timer1.Enabled = False
 
     End Sub

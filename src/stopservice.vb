@@ -38,8 +38,8 @@ Public Class stopservice
             Form1.txttimer.Text = "86400"
             Form1.timtimer.Enabled = True
         End If
-        ' With no selection, SelectedIndex is -1, so no branch above runs and txttimer and
-        ' timtimer keep their earlier state, while these lines still run.
+        ' With no selection, SelectedIndex is -1: nothing is suspended and the dialog stays open.
+        If ComboBox1.SelectedIndex = -1 Then Return
         Form1.btndelay.Visible = False 'הופך להשעיית הגנה
         Form1.btnstopdelay.Visible = True 'מבטל השעיה
         Form1.Label13.Text = "בטל השעיה"

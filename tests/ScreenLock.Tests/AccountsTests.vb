@@ -72,6 +72,19 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
+    Public Sub VerifyBoxIsNotFilledFromThePickedAccount()
+        UI.Run(Sub()
+                   AddAccount(OpenAccounts(), "dana")
+                   Dim form = OpenAccounts()
+                   form.ComboBox1.SelectedIndex = 1
+                   Assert.Equal("", form.txtferify.Text)
+                   UI.Type(form.txtPassword, "new")
+                   UI.Click(form.BtnSave)
+                   Assert.Equal({Saved, "הסיסמאות לא תואמות נסה שנית"}, Messages)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NewAccountIsKept()
         UI.Run(Sub()
                    Dim form = OpenAccounts()

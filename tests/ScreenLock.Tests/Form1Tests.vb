@@ -50,8 +50,10 @@ Public Class Form1Tests
                    Assert.True(main.Visible)
                    UI.Click(main.btndelay)
                    UI.Click(Forms.stopservice.Button1)
-                   Assert.False(main.timtimer.Enabled)
+                   AssertNotSuspended(main)
                    Assert.Equal("", main.txttimer.Text)
+                   Assert.True(Forms.stopservice.Visible)
+                   Assert.Empty(Messages)
                End Sub)
     End Sub
 

@@ -18,8 +18,6 @@ Friend Module UI
     Public Sub Run(body As Action, Optional keepDatabase As Boolean = False)
         If Not keepDatabase Then IO.File.Delete(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ScreenLock.db"))
         Messages.Clear()
-        ' The start command makes the Run key, which Mono's registry lacks at first.
-        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").Close()
         Answer = DialogResult.Yes
         Dim failure As Exception = Nothing
         Dim thread As New Thread(
