@@ -99,10 +99,7 @@ Public Class accountsedit
             Return
 
         End If
-        Dim p As MsgBoxResult
-
-        p = MsgBox("אתה בטוח שאתה רוצה למחוק את הרשומה?", MsgBoxStyle.YesNo, "אתה בטוח")
-        If p = MsgBoxResult.Yes Then
+        If MsgBox("אתה בטוח שאתה רוצה למחוק את הרשומה?", MsgBoxStyle.YesNo, "אתה בטוח") = MsgBoxResult.Yes Then
             Try
                 Me.TblusersaccoutsBindingSource.RemoveCurrent()
             Catch ex As Exception
